@@ -1,6 +1,6 @@
 Public Class DRADEREX_NmrChoice
 
-    ' Shows the reading each time the form is shown, and takes the place of the form shown before.
+    ' Shows the reading each time the form is shown, as the form that the next one opening hides.
     Private Sub DRADEREX_NmrChoice_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
         If Not Visible Then Exit Sub
         DRADEREX_NmrMain.WhichIntrp = "DRADEREX_NmrChoice"
