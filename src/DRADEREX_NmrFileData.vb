@@ -18,8 +18,8 @@ Public Class DRADEREX_NmrFileData
         DRADEREX_NmrMain.IntrpName1 = ""
         '  Get full name
         IntLocatn = CStr(InStr(DRADEREX_NmrNamesList.Text, ","))
-        ' Left takes the characters before the comma; an item without a comma gives length -1 and
-        ' throws.
+        ' Left takes the characters before the comma; with no name chosen, OK reads nothing.
+        If IntLocatn = 0 Then Exit Sub
         DRADEREX_NmrMain.IntrpName1 = Strings.Left(DRADEREX_NmrNamesList.Text, IntLocatn - 1)
         DRADEREX_NmrMain.FULLNME = DRADEREX_NmrMain.IntrpName1
         DRADEREX_NmrMain.ReadNme = DRADEREX_NmrMain.IntrpName1

@@ -67,6 +67,9 @@ Public Class NmrTests
 
     <Fact>
     Public Sub OkTakesChosenNameIntoReadingShownOnChoice()
+        Choose(Nothing)
+        Assert.Equal("", Main.FULLNME)
+        Assert.False(My.Forms.DRADEREX_NmrChoice.Visible)
         Choose("AARON CHARLES RODGERS,  DOB1: =  12/2/1983")
         Assert.Equal("AARON CHARLES RODGERS", Main.FULLNME)
         Assert.Equal("AARON CHARLES RODGERS", Main.ReadNme)
