@@ -3,7 +3,7 @@ Imports System.IO
 Public Class DRADEREX_NmrFileData
 
     Public Shared NmrStrngData As String  'names data obtained from VelraLinNmrDataFile.Txt data
-    Public Shared IntLocatn As String
+    Public Shared IntLocatn As Integer
     Public NmrNmbrAllow As Integer
 
     Public Sub DRADEREX_NmrFileData_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -17,14 +17,14 @@ Public Class DRADEREX_NmrFileData
         ' The sequence of code is important. So pay attention ! 
         DRADEREX_NmrMain.IntrpName1 = ""
         '  Get full name
-        IntLocatn = CStr(InStr(DRADEREX_NmrNamesList.Text, ","))
+        IntLocatn = InStr(DRADEREX_NmrNamesList.Text, ",")
         ' Left takes the characters before the comma; with no name chosen, OK reads nothing.
         If IntLocatn = 0 Then Exit Sub
         DRADEREX_NmrMain.IntrpName1 = Strings.Left(DRADEREX_NmrNamesList.Text, IntLocatn - 1)
         DRADEREX_NmrMain.FULLNME = DRADEREX_NmrMain.IntrpName1
         DRADEREX_NmrMain.ReadNme = DRADEREX_NmrMain.IntrpName1
         '  Get first name
-        IntLocatn = CStr(InStr(DRADEREX_NmrNamesList.Text, " "))
+        IntLocatn = InStr(DRADEREX_NmrNamesList.Text, " ")
         DRADEREX_NmrMain.FRSTNME = " "
         ' The first space of the item lies inside the name part, so its position also holds within
         ' IntrpName1.
