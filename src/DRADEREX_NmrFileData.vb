@@ -35,7 +35,6 @@ Public Class DRADEREX_NmrFileData
         ' Reading from either standard entry - which includes Delimiter Count or from Names file data with Format DateTime
         DRADEREX_NmrEntr.SeparateCount()
         DRADEREX_NmrMain.ReadInitial = 1
-        DRADEREX_NmrMain.SaveNmrToFileName = DRADEREX_NmrMain.SaveNmrToFileName
         DRADEREX_NmrMain.CalcDOB1YrNmrDays()
         DRADEREX_NmrChoice.Show()
     End Sub

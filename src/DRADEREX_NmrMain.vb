@@ -12,7 +12,6 @@ Public Class DRADEREX_NmrMain
     Public DOB1Yr As Integer
     Public NmrDays As Long
     Public ReadInitial As Integer
-    Public SaveNmrToFileName As String
 
     Public Sub HideWhichIntrp()
         Application.OpenForms(WhichIntrp)?.Hide()
@@ -29,7 +28,6 @@ Public Class DRADEREX_NmrMain
         DOB1Yr = 0
         NmrDays = 0
         ReadInitial = 0
-        SaveNmrToFileName = ""
     End Sub
 
     Public Sub CalcDOB1YrNmrDays()
